@@ -13,12 +13,12 @@ Public Class relatorio
         With problema
             ' Codes not matched below leave the previous text in prob and sec, which is empty on
             ' first show.
-            If .prob = "dim" Then
+            If .a = "dim" Then
                 prob = "DIMENSIONAMENTO"
-            ElseIf .prob = "verif" Then
+            ElseIf .a = "verif" Then
                 prob = "VERIFICAÇÃO (Cálculo da Vazão)"
             End If
-            If .prob = "det" Then
+            If .a = "det" Then
                 prob = "VERIFICAÇÃO (Cálculo da Lâmina d'agua)"
             End If
 

@@ -1,0 +1,4 @@
+' Opened only by geom.cmdtabela1_Click, which no control calls; a plain form.
+Public Class Tabela
+
+End Class
