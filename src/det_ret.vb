@@ -45,7 +45,7 @@ Public Class det_ret
                 ' (nQ/(B√I))^0.6. For example, RugF 0.015, Q 1, B 1 and I 0.001 give about 0.64 m.
                 YY(1) = ((.RugF * .Q) / (B * Math.Sqrt(.I))) ^ (0.6)
                 YYY = YY(1)
-                .Rug = Math.Sqrt(((B / YYY * (.RugF) ^ 2) + 2 * Math.Sqrt(1 + .Z ^ 2) * (.RugT ^ 2)) / (B / YYY + 2 * Math.Sqrt(1 + .Z ^ 2)))
+                Rug = Math.Sqrt(((B / YYY * (.RugF) ^ 2) + 2 * Math.Sqrt(1 + .Z ^ 2) * (.RugT ^ 2)) / (B / YYY + 2 * Math.Sqrt(1 + .Z ^ 2)))
                 Call Fsub()
                 F(1) = FF
                 ' The secant step needs a second, distinct point before it can run.

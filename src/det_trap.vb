@@ -56,7 +56,7 @@ Public Class det_trap
                 YYY = YY(1)
                 ' Composite roughness is the root of the squared n values weighted by bottom width
                 ' B and the two sides Y·√(1+z²), all divided through by Y.
-                Pai.Rug = Math.Sqrt(((B / YYY) * (Pai.RugF ^ 2) + 2 * Math.Sqrt(1 + Pai.Z ^ 2) * (Pai.RugT ^ 2)) / ((B / YYY) + 2 * Math.Sqrt(1 + Pai.Z ^ 2))) 'rugoses combinadas
+                Rug = Math.Sqrt(((B / YYY) * (Pai.RugF ^ 2) + 2 * Math.Sqrt(1 + Pai.Z ^ 2) * (Pai.RugT ^ 2)) / ((B / YYY) + 2 * Math.Sqrt(1 + Pai.Z ^ 2))) 'rugoses combinadas
                 Fsub()
                 F(1) = FF
                 ' Secant needs two starting points; the second is 10% above the first.

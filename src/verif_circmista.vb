@@ -20,7 +20,7 @@ Public Class verif_circmista
                 m = Y / R
                 ' Combined roughness: a weighted square-root mean of the bottom (.RugF) and side
                 ' (.RugT) roughnesses, weighted by lengths relative to R.
-                Rug = Math.Sqrt((ACT(10) * .RugF ^ 2 + ((m - 1) * Math.Sqrt(1 + Z ^ 2) + Z) * .RugT ^ 2) / ((m - 1) * Math.Sqrt(1 + Z ^ 2) + Z + Math.Atan(Z)))
+                Rug = Math.Sqrt((ACT(10) * .RugF ^ 2 + ((m - 1) * Math.Sqrt(1 + Z ^ 2) + Z) * .RugT ^ 2) / ((m - 1) * Math.Sqrt(1 + Z ^ 2) + Z + ACT(10)))
                 ' Dimensionless shape factor. K^(8/3) equals (A/R²)^(5/3) divided by (P/R)^(2/3),
                 ' so the Manning flow A·Rh^(2/3)·√I/n becomes (R·K)^(8/3)·√I/Rug.
                 K = ((1 / Z * ((m * Z + Math.Sqrt(1 + Z ^ 2) - Z) ^ 2 - (1 - Z * ACT(10)))) ^ (5 / 3) / (2 / Z * ((Z * (m - 1) + Math.Sqrt(1 + Z ^ 2)) * Math.Sqrt(1 + Z ^ 2) - (1 - Z * ACT(10)))) ^ (2 / 3)) ^ (3 / 8)
