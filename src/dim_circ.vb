@@ -46,8 +46,8 @@ Public Class dim_circ
             X = 1 - (2 * C.m)
             ' TET is the central angle subtended by the water surface, found from X = 1 - 2m. m
             ' must lie between 0 and 1, or the square root gives NaN with no exception raised.
-            ' Example: m = 0.5 gives X = 0 and TET = 3.1459.
-            TET = 2 * (1.57295 - Math.Atan(X / Math.Sqrt(1 - (X ^ 2))))
+            ' Example: m = 0.5 gives X = 0 and TET = π.
+            TET = 2 * (Math.PI / 2 - Math.Atan(X / Math.Sqrt(1 - (X ^ 2))))
             AA = (TET - (Math.Sin(TET))) / 8
             BB = (((1 - (Math.Sin(TET) / TET)) / 4) ^ (2 / 3))
             K1 = (AA * BB) ^ 0.375

@@ -46,7 +46,7 @@ Public Class verif_circ
                 ' TET is the central angle under the water surface. m must lie in 0..1; outside
                 ' that, the square root is of a negative and every result becomes NaN without an
                 ' exception.
-                TET = 2.0 * (1.57295 - Math.Atan(X / Math.Sqrt(1.0 - X ^ 2)))
+                TET = 2.0 * (Math.PI / 2 - Math.Atan(X / Math.Sqrt(1.0 - X ^ 2)))
                 AA = (TET - Math.Sin(TET)) / 8
                 BB = ((1 - (Math.Sin(TET) / TET)) / 4) ^ (2 / 3)
                 K1 = (AA * BB) ^ (3 / 8)
@@ -58,7 +58,7 @@ Public Class verif_circ
 
 
                 B = D * Math.Sin(TET / 2)
-                ' Example: D = 1 and m = 0.5 give TET ≈ 3.146 and A ≈ 0.394 m².
+                ' Example: D = 1 and m = 0.5 give TET = π and A ≈ 0.393 m².
                 A = (D ^ 2) * (TET - Math.Sin(TET)) / 8
                 Vmed = .Q / A
                 HM = A / B
