@@ -118,7 +118,6 @@ Partial Class problema
         Me.Controls.Add(Me.cmdvoltar3)
         Me.Controls.Add(Me.CmdProx3)
         Me.Controls.Add(Me.GroupBox1)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "problema"
