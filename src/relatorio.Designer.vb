@@ -122,7 +122,6 @@ Partial Class relatorio
         '
         Me.toolStripSeparator1.Name = "toolStripSeparator1"
         Me.toolStripSeparator1.Size = New System.Drawing.Size(6, 25)
-        Me.toolStripSeparator1.Visible = False
         '
         'PrintPreviewToolStripButton
         '
@@ -132,7 +131,6 @@ Partial Class relatorio
         Me.PrintPreviewToolStripButton.Name = "PrintPreviewToolStripButton"
         Me.PrintPreviewToolStripButton.Size = New System.Drawing.Size(23, 22)
         Me.PrintPreviewToolStripButton.Text = "Print Preview"
-        Me.PrintPreviewToolStripButton.Visible = False
         '
         'PrintToolStripButton
         '
@@ -142,13 +140,11 @@ Partial Class relatorio
         Me.PrintToolStripButton.Name = "PrintToolStripButton"
         Me.PrintToolStripButton.Size = New System.Drawing.Size(23, 22)
         Me.PrintToolStripButton.Text = "&Print"
-        Me.PrintToolStripButton.Visible = False
         '
         'ToolStripSeparator2
         '
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 25)
-        Me.ToolStripSeparator2.Visible = False
         '
         'tamfonte
         '
@@ -162,7 +158,6 @@ Partial Class relatorio
         Me.tamfonte.ThousandsSeparator = True
         Me.ToolTip1.SetToolTip(Me.tamfonte, "Tamanho Da Fonte")
         Me.tamfonte.Value = New Decimal(New Integer() {1, 0, 0, 0})
-        Me.tamfonte.Visible = False
         '
         'PrintPreviewDialog1
         '
