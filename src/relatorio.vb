@@ -193,6 +193,7 @@ Public Class relatorio
             ' The reader is built anew on each preview, because an earlier print or preview has
             ' already read it to the end.
             leitor = New StringReader(texto)
+            Dim controlador = PrintDocument1.PrintController
             With New PrintPreviewDialog
                 .Document = PrintDocument1
                 .Text = "Visualizando a impressão: " & Pai.Nome_proj
@@ -201,6 +202,8 @@ Public Class relatorio
                 .FormBorderStyle = FormBorderStyle.Fixed3D
                 .ShowDialog()
             End With
+            ' Mono's preview leaves its own controller on the document, and Print would draw into it.
+            PrintDocument1.PrintController = controlador
         Catch ex As Exception
             MsgBox(ex.Message.ToString, MsgBoxStyle.Critical, "Erro na visualização da impressão")
         End Try
