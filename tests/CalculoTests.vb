@@ -3,35 +3,10 @@
 ' with the composite roughness n = √(Σ Pi·ni² / P) of the wetted parts, solved by hand.
 Public Class CalculoTests
 
-    Private Shared Function Ret(g As Canais3.geom) As RadioButton
-        Return g.RBret
-    End Function
-    Private Shared Function Trap(g As Canais3.geom) As RadioButton
-        Return g.RBtrap
-    End Function
-    Private Shared Function Circ(g As Canais3.geom) As RadioButton
-        Return g.RBcirc
-    End Function
-    Private Shared Function Mista(g As Canais3.geom) As RadioButton
-        Return g.RBtrap_ret
-    End Function
-    Private Shared Function CircMista(g As Canais3.geom) As RadioButton
-        Return g.RBcirc_incli
-    End Function
-    Private Shared Function Dimens(pr As Canais3.problema) As RadioButton
-        Return pr.RBdimens
-    End Function
-    Private Shared Function Vazao(pr As Canais3.problema) As RadioButton
-        Return pr.RBverif
-    End Function
-    Private Shared Function Lamina(pr As Canais3.problema) As RadioButton
-        Return pr.RBdet
-    End Function
-
     <Fact>
     Public Sub Dimensionamento_retangular()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Ret, "0.015", "0.015", AddressOf Dimens)
+            p.Ate_tela(Function(g) g.RBret, "0.015", "0.015", Function(pr) pr.RBdimens)
             p.Faca(Sub()
                        With Forms.dim_ret
                            .txtvazao.Text = "2" : .txtdeclfundo.Text = "0.001" : .txtm.Text = "2"
@@ -47,7 +22,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Dimensionamento_trapezoidal()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Trap, "0.020", "0.015", AddressOf Dimens)
+            p.Ate_tela(Function(g) g.RBtrap, "0.020", "0.015", Function(pr) pr.RBdimens)
             p.Faca(Sub()
                        With Forms.dim_trap
                            .txtvazao.Text = "2" : .txtdeclfundo.Text = "0.001" : .txtm.Text = "2" : .txtZ.Text = "1"
@@ -63,7 +38,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Dimensionamento_circular()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Circ, "0.013", "", AddressOf Dimens)
+            p.Ate_tela(Function(g) g.RBcirc, "0.013", "", Function(pr) pr.RBdimens)
             p.Faca(Sub()
                        With Forms.dim_circ
                            .txtvazao.Text = "0.5" : .txtdeclifundo.Text = "0.001" : .txtm.Text = "0.5"
@@ -79,7 +54,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Dimensionamento_circular_mista()
         Using p As New Programa()
-            p.Ate_tela(AddressOf CircMista, "0.015", "0.015", AddressOf Dimens)
+            p.Ate_tela(Function(g) g.RBcirc_incli, "0.015", "0.015", Function(pr) pr.RBdimens)
             p.Faca(Sub()
                        With Forms.dim_circmista
                            .txtvazao.Text = "2" : .txtdeclfundo.Text = "0.001" : .txtm.Text = "2" : .txtZ.Text = "1"
@@ -96,7 +71,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Vazao_retangular()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Ret, "0.015", "0.015", AddressOf Vazao)
+            p.Ate_tela(Function(g) g.RBret, "0.015", "0.015", Function(pr) pr.RBverif)
             p.Faca(Sub()
                        With Forms.verif_ret
                            .txtlargurafundo.Text = "2" : .txtdeclfundo.Text = "0.001" : .txty.Text = "1"
@@ -111,7 +86,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Vazao_trapezoidal()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Trap, "0.020", "0.015", AddressOf Vazao)
+            p.Ate_tela(Function(g) g.RBtrap, "0.020", "0.015", Function(pr) pr.RBverif)
             p.Faca(Sub()
                        With Forms.verif_trap
                            .txtlagurafundo.Text = "2" : .txtdeclfundo.Text = "0.001" : .txty.Text = "1" : .txtZ.Text = "1.5"
@@ -127,7 +102,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Vazao_circular()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Circ, "0.013", "", AddressOf Vazao)
+            p.Ate_tela(Function(g) g.RBcirc, "0.013", "", Function(pr) pr.RBverif)
             p.Faca(Sub()
                        With Forms.verif_circ
                            .txtD.Text = "1" : .txtdeclifundo.Text = "0.001" : .txtm.Text = "0.5"
@@ -143,7 +118,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Vazao_mista_trapezoidal_retangular()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Mista, "", "", AddressOf Vazao)
+            p.Ate_tela(Function(g) g.RBtrap_ret, "", "", Function(pr) pr.RBverif)
             p.Faca(Sub()
                        With Forms.verif_mista
                            .txtdecliv.Text = "0.001"
@@ -166,7 +141,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Vazao_circular_mista()
         Using p As New Programa()
-            p.Ate_tela(AddressOf CircMista, "0.015", "0.015", AddressOf Vazao)
+            p.Ate_tela(Function(g) g.RBcirc_incli, "0.015", "0.015", Function(pr) pr.RBverif)
             p.Faca(Sub()
                        With Forms.verif_circmista
                            .txtraio.Text = "1" : .txtdeclfundo.Text = "0.001" : .txtaltura.Text = "2" : .txtZ.Text = "2"
@@ -184,7 +159,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Lamina_retangular_nos_dois_modos()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Ret, "0.020", "0.015", AddressOf Lamina)
+            p.Ate_tela(Function(g) g.RBret, "0.020", "0.015", Function(pr) pr.RBdet)
             p.Faca(Sub()
                        With Forms.det_ret
                            .txtvazao.Text = "2" : .txtdeclfundo.Text = "0.001" : .txtentrada.Text = "2"
@@ -213,7 +188,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Lamina_trapezoidal_nos_dois_modos()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Trap, "0.020", "0.015", AddressOf Lamina)
+            p.Ate_tela(Function(g) g.RBtrap, "0.020", "0.015", Function(pr) pr.RBdet)
             p.Faca(Sub()
                        With Forms.det_trap
                            .txtvazao.Text = "2" : .txtdeclfundo.Text = "0.001" : .txtZ.Text = "1" : .txtentrada.Text = "2"
@@ -240,7 +215,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Lamina_circular_e_escoamento_sob_pressao()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Circ, "0.013", "", AddressOf Lamina)
+            p.Ate_tela(Function(g) g.RBcirc, "0.013", "", Function(pr) pr.RBdet)
             p.Faca(Sub()
                        With Forms.det_circ
                            .txtvazao.Text = "0.3" : .txtdeclifundo.Text = "0.001" : .txtdiam.Text = "1"
@@ -263,7 +238,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Lamina_mista_e_vazao_somente_no_leito_principal()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Mista, "", "", AddressOf Lamina)
+            p.Ate_tela(Function(g) g.RBtrap_ret, "", "", Function(pr) pr.RBdet)
             p.Faca(Sub()
                        With Forms.det_mista
                            .txtvazao.Text = "40" : .txtdecliv.Text = "0.001"
@@ -290,7 +265,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Lamina_circular_mista()
         Using p As New Programa()
-            p.Ate_tela(AddressOf CircMista, "0.015", "0.015", AddressOf Lamina)
+            p.Ate_tela(Function(g) g.RBcirc_incli, "0.015", "0.015", Function(pr) pr.RBdet)
             p.Faca(Sub()
                        With Forms.det_circmista
                            .txtraio.Text = "1" : .txtdeclfundo.Text = "0.001" : .txtvazao.Text = "8" : .txtZ.Text = "2"
@@ -306,7 +281,7 @@ Public Class CalculoTests
     <Fact>
     Public Sub Campo_vazio_mostra_o_erro_e_fica_na_tela()
         Using p As New Programa()
-            p.Ate_tela(AddressOf Ret, "0.015", "0.015", AddressOf Lamina)
+            p.Ate_tela(Function(g) g.RBret, "0.015", "0.015", Function(pr) pr.RBdet)
             p.Faca(Sub() Forms.det_ret.txtdeclfundo.Text = "0.001")
             Assert.Equal("Erro: Erro: Campo vazio ou invalido", p.Modal(Sub() Forms.det_ret.CmdProx4.PerformClick()))
             p.Faca(Sub()
