@@ -25,6 +25,7 @@ Public Class dim_ret
                 .Q = CDbl(txtvazao.Text)
                 .I = CDbl(txtdeclfundo.Text)
                 .m = CDbl(txtm.Text)
+                .Z = 0
 
 
                 resultados_dim.rel = "Vazão de projeto (m³/s)= " & txtvazao.Text & vbNewLine & "Declividade de fundo (m/m)= " & txtdeclfundo.Text & vbNewLine & "Razão de aspecto (m=b/y)= " & txtm.Text
