@@ -20,6 +20,32 @@ Public Class CalculoTests
     End Sub
 
     <Fact>
+    Public Sub Dimensionamento_retangular_depois_de_um_trapezoidal()
+        Using p As New Programa()
+            p.Ate_tela(Function(g) g.RBtrap, "0.015", "0.015", Function(pr) pr.RBdimens)
+            p.Faca(Sub()
+                       With Forms.dim_trap
+                           .txtvazao.Text = "2" : .txtdeclfundo.Text = "0.001" : .txtm.Text = "2" : .txtZ.Text = "1"
+                           .CmdProx4.PerformClick()
+                       End With
+                       Forms.resultados_dim.cmdvoltar5.PerformClick()
+                       Forms.dim_trap.cmdvoltar4.PerformClick()
+                       Forms.problema.cmdvoltar3.PerformClick()
+                       Forms.geom.RBret.PerformClick()
+                       Forms.geom.CmdProx2.PerformClick()
+                       Forms.problema.CmdProx3.PerformClick()
+                       With Forms.dim_ret
+                           .txtvazao.Text = "2" : .txtdeclfundo.Text = "0.001" : .txtm.Text = "2"
+                           .CmdProx4.PerformClick()
+                       End With
+                   End Sub)
+            ' The trapezoid's side slope stays in Pai; the rectangle is still the one of
+            ' Dimensionamento_retangular, with Z = 0.
+            Assert.Equal({"0.015", "0.00", "0.90", "1.80", "1.62", "1.80", "1.24", "2.00", "0.42", "0.00100"}, p.Resultados())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Dimensionamento_trapezoidal()
         Using p As New Programa()
             p.Ate_tela(Function(g) g.RBtrap, "0.020", "0.015", Function(pr) pr.RBdimens)
