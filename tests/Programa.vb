@@ -76,11 +76,11 @@ Public Class Programa
 
     ' From the welcome screen through the project data and the section, with its roughness, to
     ' the problem screen.
-    Public Sub Ate_problema(secao As Func(Of Canais3.geom, RadioButton), rug1 As String, Optional rug2 As String = "")
+    Public Sub Ate_problema(secao As Func(Of Canais3.geom, RadioButton), rug1 As String, Optional rug2 As String = "", Optional descricao As String = "Canal de teste")
         Faca(Sub()
                  Forms.Inicio.Button1.PerformClick()
                  Forms.Form1.txtnome.Text = "Canal Teste"
-                 Forms.Form1.txtdescr.Text = "Canal de teste"
+                 Forms.Form1.txtdescr.Text = descricao
                  Forms.Form1.CmdProx1.PerformClick()
                  secao(Forms.geom).PerformClick()
                  Forms.geom.txtrug1.Text = rug1

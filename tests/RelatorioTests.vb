@@ -5,9 +5,8 @@ Public Class RelatorioTests
     ' The discharge of the mixed trapezoidal/rectangular section, then Gerar Relatório.
     Private Shared Function Relatorio(descricao As String) As Programa
         Dim p As New Programa()
-        p.Ate_problema(Function(g) g.RBtrap_ret, "", "")
+        p.Ate_problema(Function(g) g.RBtrap_ret, "", "", descricao)
         p.Faca(Sub()
-                   Forms.Pai.descr_proj = descricao
                    Forms.problema.RBverif.PerformClick()
                    Forms.problema.CmdProx3.PerformClick()
                    With Forms.verif_mista
