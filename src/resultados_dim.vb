@@ -8,6 +8,10 @@ Public Class resultados_dim
     ''' </summary>
     Private Sub cmdvoltar5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdvoltar5.Click
         Me.Hide()
+        ' Rows a circular or mixed section hid come back for the next run, which may fill them.
+        For Each linha As Control In Controls
+            linha.Visible = True
+        Next
 
         ' Reopens the input screen that matches the problem type (.a) and section (.secao). If no
         ' pair matches, this form is already hidden and no screen is left open.
