@@ -135,4 +135,35 @@ Public Class NavegacaoTests
             Assert.True(p.Pai.IsDisposed)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Linhas_escondidas_por_uma_secao_circular_voltam_na_seguinte()
+        Using p As New Programa()
+            p.Ate_tela(Function(g) g.RBcirc, "0.013", "", Function(pr) pr.RBverif)
+            p.Faca(Sub()
+                       With Forms.verif_circ
+                           .txtD.Text = "1" : .txtdeclifundo.Text = "0.001" : .txtm.Text = "0.5"
+                           .CmdProx4.PerformClick()
+                       End With
+                   End Sub)
+            p.Faca(Sub()
+                       Assert.False(Forms.resultados_dim.Label10.Visible)
+                       Forms.resultados_dim.cmdvoltar5.PerformClick()
+                       Forms.verif_circ.cmdvoltar4.PerformClick()
+                       Forms.problema.cmdvoltar3.PerformClick()
+                       Forms.geom.RBret.PerformClick()
+                       Forms.geom.txtrug1.Text = "0.015"
+                       Forms.geom.txtrug2.Text = "0.015"
+                       Forms.geom.CmdProx2.PerformClick()
+                       Forms.problema.CmdProx3.PerformClick()
+                       With Forms.verif_ret
+                           .txtlargurafundo.Text = "2" : .txtdeclfundo.Text = "0.001" : .txty.Text = "1"
+                           .CmdProx4.PerformClick()
+                       End With
+                       ' The rectangle fills all ten rows.
+                       Assert.True(Forms.resultados_dim.Label10.Visible)
+                       Assert.True(Forms.resultados_dim.TextBox10.Visible)
+                   End Sub)
+        End Using
+    End Sub
 End Class
