@@ -11,7 +11,7 @@ Public Class verif_circmista
                 .I = txtdeclfundo.Text
                 Y = txtaltura.Text
                 Z = txtZ.Text
-                resultados_dim.rel = "Declividade de fundo (m/m) = " & txtdeclfundo.Text & "Raio do fundo (m)=" & txtraio.Text & vbCrLf & "Declividade de talude (zH:1V)=" & txtZ.Text & vbCrLf & "Altura de água  (m)= " & txtaltura.Text
+                resultados_dim.rel = "Declividade de fundo (m/m) = " & txtdeclfundo.Text & vbCrLf & "Raio do fundo (m)=" & txtraio.Text & vbCrLf & "Declividade de talude (zH:1V)=" & txtZ.Text & vbCrLf & "Altura de água  (m)= " & txtaltura.Text
 
                 PI = 4 * Math.Atan(1)
                 ' Half-angle of the rounded bottom, π/2 − atan(Z); for Z = 1 it is π/4 ≈ 0.785

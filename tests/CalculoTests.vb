@@ -179,6 +179,8 @@ Public Class CalculoTests
             ' A = (2φ − sin2φ)/2 + (0.894 + 8.47)/2·1.894 = 8.94, P = 9.40, T = 8.47;
             ' Q = 8.94·(8.94/9.40)^(2/3)·√0.001/0.015 = 18.21, V = 2.04, Fr = 2.04/√(9.81·8.94/8.47) = 0.63.
             Assert.Equal({"0.015", "2.00", "2.00", "1.00", "8.94", "8.47", "2.04", "18.21", "0.63", "0.00100"}, p.Resultados())
+            ' The inputs the report lists, a line each.
+            p.Faca(Sub() Assert.StartsWith("Declividade de fundo (m/m) = 0.001" & vbCrLf & "Raio do fundo (m)=1" & vbCrLf, Forms.resultados_dim.rel))
         End Using
     End Sub
 
