@@ -86,6 +86,7 @@ Public Class det_circ
             Fr = Vmed / (9.8 * Hmed) ^ 0.5
         Catch Em As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
         With resultados_dim
 

@@ -21,11 +21,6 @@ Public Class det_circmista
     Public P As Double
 
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
-        Me.Hide()
-        resultados_dim.MdiParent = Pai
-        resultados_dim.Show()
-        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
-        resultados_dim.Dock = System.Windows.Forms.DockStyle.Fill
         Try
             Dim thisform As Pai = Pai
             R = txtraio.Text
@@ -68,10 +63,9 @@ terminou:
             thisform = Nothing
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
 
-        ' This is outside the Try, so after a failed conversion the results form shows the values
-        ' left from before.
         With resultados_dim
             .Label1.Text = "Rugosidade (SI)="
             .Label2.Text = "Ângulo de Talude (zH:1V)="
@@ -94,6 +88,11 @@ terminou:
             .TextBox9.Text = Format(Fr, "#0.00")
             .TextBox10.Text = Format(I, "0.00000")
         End With
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = System.Windows.Forms.DockStyle.Fill
     End Sub
     Private Sub F3()
         ' Depends only on Z, so the area computed after the loop can reuse it.

@@ -30,13 +30,13 @@ Public Class det_ret
                 .I = txtdeclfundo.Text
                 ' A rectangular section has zero side slope.
                 .Z = 0
+                If chklam.Checked = True Then B = txtentrada.Text Else Y = txtentrada.Text
             Catch ex As Exception
                 MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
                 Exit Sub
             End Try
             If chklam.Checked = True Then
                 'verifica se o botao esta pressionado
-                B = txtentrada.Text
                 resultados_dim.rel = "Vazão de projeto (m³/s)= " & txtvazao.Text & vbCrLf & _
                                      "Declividade de fundo (m/m)= " & txtdeclfundo.Text & vbCrLf & _
                                      "Declividade de talude (zH:1V)= 0" & vbCrLf & _
@@ -68,7 +68,6 @@ Public Class det_ret
                     F(JJ + 1) = FF
                 Next JJ
             Else
-                Y = txtentrada.Text
                 resultados_dim.rel = "Vazão de projeto (m³/s)= " & txtvazao.Text & vbCrLf & _
                                      "Declividade de fundo (m/m)= " & txtdeclfundo.Text & vbCrLf & _
                                      "Declividade de talude (zH:1V)= 0" & vbCrLf & _

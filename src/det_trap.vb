@@ -26,24 +26,19 @@ Public Class det_trap
     End Sub
     Private Sub CmdProx4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
 
-        Me.Hide()
-        resultados_dim.MdiParent = Pai
-        resultados_dim.Show()
-        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
-        resultados_dim.Dock = DockStyle.Fill
         With Pai
             Try
                 ' Text converts to Double through the current culture. On failure the message
-                ' shows and the earlier Pai values are kept.
+                ' shows and this form stays on screen.
                 Pai.Q = txtvazao.Text
                 Pai.I = txtdeclfundo.Text
                 Pai.Z = txtZ.Text
+                If chklam.Checked = True Then B = txtentrada.Text Else Y = txtentrada.Text
             Catch ex As Exception
                 MsgBox("Erro: Campo vazio ou invalido", 16, "Erro")
+                Exit Sub
             End Try
             If chklam.Checked = True Then
-
-                B = txtentrada.Text
 
                 resultados_dim.rel = "Vazão de projeto (m³/s)= " + txtvazao.Text + vbCrLf + _
                 "Declividade de fundo (m/m)= " + txtdeclfundo.Text + vbCrLf + _
@@ -82,7 +77,6 @@ Public Class det_trap
                 Next
 
             Else
-                Y = txtentrada.Text 'lamina dado
                 resultados_dim.rel = "Vazão de projeto (m³/s)= " + txtvazao.Text + vbCrLf + _
                  "Declividade de fundo (m/m)= " + txtdeclfundo.Text + vbCrLf + _
                  "Declividade de talude (zH:1V)= " + txtZ.Text + vbCrLf + _
@@ -152,6 +146,11 @@ Public Class det_trap
             .TextBox9.Text = Format(Fr, "#0.00")
             .TextBox10.Text = Format(Pai.I, "0.00000")
         End With
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
 
     End Sub
 

@@ -23,11 +23,6 @@ Public Class dim_circ
     End Sub
 
     Private Sub CmdProx3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
-        Me.Hide()
-        resultados_dim.MdiParent = Pai
-        resultados_dim.Show()
-        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
-        resultados_dim.Dock = DockStyle.Fill
         'passando informações para o form abaixo
         Dim C As Pai
         Try
@@ -65,6 +60,7 @@ Public Class dim_circ
 
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
         With resultados_dim
             .Label1.Text = "Rugosidade (SI)="
@@ -88,6 +84,11 @@ Public Class dim_circ
             .TextBox8.Text = Format(Fr, "#0.00")
             .TextBox9.Text = Format(Pai.I, "0.00000")
         End With
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
     End Sub
     Private Sub FKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
 

@@ -50,6 +50,7 @@ Public Class dim_circmista
             End With
         Catch ex As Exception 'erro manipulação de dados
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
         'mostra resultados na janela resultados_dim.form
         With resultados_dim

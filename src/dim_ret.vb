@@ -13,13 +13,6 @@ Public Class dim_ret
 
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
 
-        Me.Hide()
-
-        resultados_dim.MdiParent = Pai
-        resultados_dim.Show()
-        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
-        resultados_dim.Dock = DockStyle.Fill
-
         Try
             With Pai
                 .Q = CDbl(txtvazao.Text)
@@ -52,9 +45,8 @@ Public Class dim_ret
 
 
         Catch ex As Exception
-            ' Execution continues after this message, so the results screen still shows the values
-            ' left from the previous run.
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
 
 
@@ -85,6 +77,13 @@ Public Class dim_ret
             .TextBox10.Text = Format(Pai.I, "0.00000")
 
         End With
+
+        Me.Hide()
+
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
     End Sub
 
     Private Sub cmdvoltar4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdvoltar4.Click

@@ -12,11 +12,6 @@ Public Class dim_trap
 
 
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
-        Me.Hide()
-        resultados_dim.MdiParent = Pai
-        resultados_dim.Show()
-        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
-        resultados_dim.Dock = DockStyle.Fill
         Try
             With Pai
                 .Q = Me.txtvazao.Text
@@ -46,6 +41,7 @@ Public Class dim_trap
 
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
 
         With resultados_dim
@@ -71,6 +67,11 @@ Public Class dim_trap
             .TextBox9.Text = Format(Fr, "#0.00")
             .TextBox10.Text = Format(Pai.I, "0.00000")
         End With
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
     End Sub
 
     Private Sub cmdvoltar4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdvoltar4.Click

@@ -27,15 +27,10 @@ Public Class verif_circ
     Private Sub CmdProx3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
         Try
 
-            Me.Hide()
-            resultados_dim.MdiParent = Pai
-            resultados_dim.Show()
-            resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
-            resultados_dim.Dock = DockStyle.Fill
             With Pai
 
                 ' Text converts implicitly, so empty or non-numeric input throws and is caught
-                ' below, but by then this form is already hidden and the results screen shown.
+                ' below, and this form stays on screen.
                 D = txtD.Text
                 .I = txtdeclifundo.Text
                 .m = txtm.Text
@@ -72,9 +67,8 @@ Public Class verif_circ
 
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
-        ' This also runs after an error, so it shows whatever the fields hold, possibly from an
-        ' earlier run.
         With resultados_dim
             .Label1.Text = "Rugosidade (SI)="
             .Label2.Text = "Lâmina (m)="
@@ -99,7 +93,11 @@ Public Class verif_circ
 
 
         End With
-
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
     End Sub
 
     ''' <summary>

@@ -36,6 +36,7 @@ Public Class verif_circmista
             End With
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
 
         With resultados_dim

@@ -8,19 +8,10 @@ Public Class verif_mista
 
 
 
-            ' The results screen is shown before any input is read, so it appears even when
-            ' reading fails.
-            Me.Hide()
-            resultados_dim.MdiParent = Pai
-            resultados_dim.Show()
-            resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
-            resultados_dim.Dock = DockStyle.Fill
-
-
             'Leitura das Caracteristicas geometricas
             I = txtdecliv.Text
             ' Each Text converts implicitly using the current culture. An empty or non-numeric
-            ' field throws and jumps to the Catch, and later fields keep their previous values.
+            ' field throws and jumps to the Catch, which leaves this form on screen.
             B0 = txtlargPR.Text
             B1 = txtlargESQ.Text
             B2 = txtlargDIR.Text
@@ -151,12 +142,11 @@ Public Class verif_mista
         Catch ex
 
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
 
         End Try
 
 
-        ' This runs whether or not the Try failed, so after an error it shows whatever values the
-        ' fields then hold.
         With resultados_dim
             .Label1.Text = "Rugosidade Equivalente (SI)="
             .Label2.Text = "Lâmina (m)="
@@ -180,7 +170,11 @@ Public Class verif_mista
             .TextBox9.Visible = False
             .TextBox10.Visible = False
         End With
-
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
 
     End Sub
 

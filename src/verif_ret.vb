@@ -5,12 +5,6 @@ Public Class verif_ret
 #Region "Verificação"
 
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
-        Me.Hide()
-        resultados_dim.MdiParent = Pai
-        resultados_dim.Show()
-        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
-        resultados_dim.Dock = DockStyle.Fill
-
         ' método de cálculo para seções retangulares
         Try
             With Pai
@@ -47,9 +41,8 @@ Public Class verif_ret
                 Fr = Vmed / (9.81 * HM) ^ 0.5
             End With
         Catch ex As Exception
-            ' The results page below is filled even after this error, showing whatever values the
-            ' fields already held.
             MsgBox("Erro: Campo vazio ou invalido", vbCritical, "Erro")
+            Exit Sub
         End Try
 
         ' montagem da página de resultados
@@ -78,6 +71,11 @@ Public Class verif_ret
 
 
         End With
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
     End Sub
 
     Private Sub cmdvoltar4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdvoltar4.Click

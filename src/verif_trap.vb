@@ -12,12 +12,6 @@ Public Class verif_trap
     Public P As Double
 
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
-        Me.Hide()
-        resultados_dim.MdiParent = Pai
-        resultados_dim.Show()
-        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
-        resultados_dim.Dock = DockStyle.Fill
-
         Try
 
 
@@ -56,6 +50,7 @@ Public Class verif_trap
             End With
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
+            Exit Sub
         End Try
 
         With resultados_dim
@@ -82,7 +77,11 @@ Public Class verif_trap
             .TextBox10.Text = Format(Pai.I, "0.00000")
 
         End With
-
+        Me.Hide()
+        resultados_dim.MdiParent = Pai
+        resultados_dim.Show()
+        resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
+        resultados_dim.Dock = DockStyle.Fill
 
     End Sub
 

@@ -308,14 +308,44 @@ Public Class CalculoTests
 
     <Fact>
     Public Sub Campo_vazio_mostra_o_erro_e_fica_na_tela()
+        ' Each input screen with its fields empty; det_ret and det_trap with all but the width or
+        ' the depth typed ("chkfundo" picks the depth).
+        Dim telas = {
+            ("RBret", "RBdimens", "dim_ret", ""), ("RBtrap", "RBdimens", "dim_trap", ""),
+            ("RBcirc", "RBdimens", "dim_circ", ""), ("RBcirc_incli", "RBdimens", "dim_circmista", ""),
+            ("RBret", "RBverif", "verif_ret", ""), ("RBtrap", "RBverif", "verif_trap", ""),
+            ("RBcirc", "RBverif", "verif_circ", ""), ("RBtrap_ret", "RBverif", "verif_mista", ""),
+            ("RBcirc_incli", "RBverif", "verif_circmista", ""), ("RBcirc", "RBdet", "det_circ", ""),
+            ("RBtrap_ret", "RBdet", "det_mista", ""), ("RBcirc_incli", "RBdet", "det_circmista", ""),
+            ("RBret", "RBdet", "det_ret", "txtvazao=2 txtdeclfundo=0.001"),
+            ("RBret", "RBdet", "det_ret", "chkfundo"),
+            ("RBtrap", "RBdet", "det_trap", "txtvazao=2 txtdeclfundo=0.001 txtZ=1"),
+            ("RBtrap", "RBdet", "det_trap", "chkfundo")}
         Using p As New Programa()
-            p.Ate_tela(Function(g) g.RBret, "0.015", "0.015", Function(pr) pr.RBdet)
-            p.Faca(Sub() Forms.det_ret.txtdeclfundo.Text = "0.001")
-            Assert.Equal("Erro: Erro: Campo vazio ou invalido", p.Modal(Sub() Forms.det_ret.CmdProx4.PerformClick()))
-            p.Faca(Sub()
-                       Assert.True(Forms.det_ret.Visible)
-                       Assert.False(Forms.resultados_dim.Visible)
-                   End Sub)
+            p.Ate_problema(Function(g) g.RBret, "0.015", "0.015")
+            p.Faca(Sub() Forms.problema.cmdvoltar3.PerformClick())
+            For Each t In telas
+                Dim tela As Form = Nothing
+                p.Faca(Sub()
+                           CType(Forms.geom.Controls.Find(t.Item1, True)(0), RadioButton).PerformClick()
+                           Forms.geom.CmdProx2.PerformClick()
+                           CType(Forms.problema.Controls.Find(t.Item2, True)(0), RadioButton).PerformClick()
+                           Forms.problema.CmdProx3.PerformClick()
+                           tela = Forms.Pai.MdiChildren.Single(Function(f) f.Visible)
+                           For Each campo In t.Item4.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                               Dim c = tela.Controls.Find(campo.Split("="c)(0), True)(0)
+                               If TypeOf c Is RadioButton Then CType(c, RadioButton).PerformClick() Else c.Text = campo.Split("="c)(1)
+                           Next
+                       End Sub)
+                Assert.Equal(t.Item3, tela.Name)
+                Assert.Equal("Erro: Erro: Campo vazio ou invalido", p.Modal(Sub() CType(tela.Controls.Find("CmdProx4", True)(0), Button).PerformClick()))
+                p.Faca(Sub()
+                           Assert.True(tela.Visible, tela.Name)
+                           Assert.False(Forms.resultados_dim.Visible, tela.Name)
+                           CType(tela.Controls.Find("cmdvoltar4", True)(0), Button).PerformClick()
+                           Forms.problema.cmdvoltar3.PerformClick()
+                       End Sub)
+            Next
         End Using
     End Sub
 End Class
