@@ -160,7 +160,7 @@ Public Class det_mista
 
 
             'calcula a largura da superficie
-            T = (B0 + B1 + B2) + (2 * Z0 * Y1) + (Z1 * Y1) + (Z2 * Y1)
+            T = (B0 + B1 + B2) + (2 * Z0 * Y0) + (Z1 * Y1) + (Z2 * Y1) + ((alfa1 + alfa2) * Z0 * Y1)
 
             'area molhada total 
             A = A1 + A2 + A0
@@ -172,14 +172,7 @@ Public Class det_mista
             Y = Y0 + Y1
 
             '## Calcula a velocidade media
-            CONT = 1
-            ' Vmed is the plain mean of the part velocities, not Q/A, so 2 and 1 m/s give 1.5
-            ' whatever the areas.
-            Vmed = Q0 / A0
-            If A1 <> 0 Then Vmed = Vmed + (Q1 / A1) : CONT = CONT + 1
-            If A2 <> 0 Then Vmed = Vmed + (Q2 / A2) : CONT = CONT + 1
-
-            Vmed = Vmed / CONT
+            Vmed = (Q0 + Q1 + Q2) / A
 
             ' Q is replaced by the sum at the final depth and differs from the entered flow by the
             ' remaining residual.

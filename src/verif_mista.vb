@@ -103,7 +103,7 @@ Public Class verif_mista
             Q0 = Math.Sqrt(I) / Rug0 * ((A0 ^ (5 / 3)) / (P0 ^ (2 / 3)))
 
             'calculando a LARGURA DA SUPERFICIE
-            T = B0 + B1 + B2 + 2 * Z0 * Y1 + (Z1 * Y1) + (Z2 * Y1)
+            T = B0 + B1 + B2 + 2 * Z0 * Y0 + (Z1 * Y1) + (Z2 * Y1) + (ALFA1 + ALFA2) * Z0 * Y1
 
             'calculando a AREA TOTAL MOLHADA 
             A = A1 + A2 + A0
@@ -115,23 +115,7 @@ Public Class verif_mista
             Y = Y0 + Y1
 
             'calculando a VELOCIDADE MEDIA
-            CONT = 1
-
-            ' This is the plain average of subsection velocities over the sections with area, not
-            ' Q/A. For example, 2 and 1 m/s give 1.5 whatever the areas.
-            Vmed = Q0 / A0
-
-            If A1 <> 0 Then
-                Vmed = Vmed + Q1 / A1
-                CONT = CONT + 1
-            End If
-
-            If A2 <> 0 Then
-                Vmed = Vmed + Q2 / A2
-                CONT = CONT + 1
-            End If
-
-            Vmed = Vmed / CONT
+            Vmed = (Q0 + Q1 + Q2) / A
 
             'calculndo a VAZAO TOTAL
             Q = Q1 + Q2 + Q0

@@ -156,11 +156,19 @@ Public Class CalculoTests
                    End Sub)
             ' Main bed: A0 = (3 + 1.5)·1.5 + 6·0.5 = 9.75, P0 = 3 + 3√2 = 7.24, Q0 = 18.80.
             ' Each side bed: A = (5 + 0.5)·0.5 = 2.75, P = 5 + 0.5√5 = 6.12, Q = 1.46.
-            ' Q = 21.71, A = 15.25, P = 19.48, T = 16, n = √((7.24·0.02² + 2·6.12·0.035²)/19.48) = 0.03030,
-            ' V = mean of the beds' velocities = 1.00.
+            ' Q = 21.71, A = 15.25, P = 19.48, T = (3 + 2·1.5) + 2·(5 + 2·0.5) = 18,
+            ' n = √((7.24·0.02² + 2·6.12·0.035²)/19.48) = 0.03030, V = Q/A = 1.42.
             Dim r = p.Resultados()
-            Assert.Equal({"0.03030", "2.00", "15.25", "16.00", "1.00", "21.71", "0.00100", "19.48"}, r.Take(8))
+            Assert.Equal({"0.03030", "2.00", "15.25", "18.00", "1.42", "21.71", "0.00100", "19.48"}, r.Take(8))
             p.Faca(Sub() Assert.False(Forms.resultados_dim.Label9.Visible))
+            ' No right bed: the main bank goes on 0.5 up on that side, T = 6 + 0.5 + 6 = 12.5;
+            ' A0 = 9.75 + 0.5²/2, A = 12.625, Q = 19.50, V = 1.54.
+            p.Faca(Sub()
+                       Forms.resultados_dim.cmdvoltar5.PerformClick()
+                       Forms.verif_mista.txtlargDIR.Text = "0" : Forms.verif_mista.txtzDIR.Text = "0"
+                       Forms.verif_mista.CmdProx4.PerformClick()
+                   End Sub)
+            Assert.Equal({"12.50", "1.54", "19.50"}, p.Resultados().Skip(3).Take(3))
         End Using
     End Sub
 
@@ -277,8 +285,9 @@ Public Class CalculoTests
                        End With
                    End Sub)
             ' The beds of Vazao_mista_trapezoidal_retangular carry 40 m³/s with 1.026 m over the banks:
-            ' y = 2.53, A = 25.27, T = 19.16, P = 21.83, n = 0.031, V (mean of the beds) = 1.31.
-            Assert.Equal({"0.031", "2.53", "25.27", "19.16", "1.31", "40.00", "0.00100", "21.83"}, p.Resultados().Take(8))
+            ' y = 2.53, A = 25.27, T = (3 + 2·1.5) + 2·(5 + 2·1.026) = 20.10, P = 21.83, n = 0.031,
+            ' V = Q/A = 1.58.
+            Assert.Equal({"0.031", "2.53", "25.27", "20.10", "1.58", "40.00", "0.00100", "21.83"}, p.Resultados().Take(8))
             ' Bank-full, the main bed alone carries A0 = 6.75, P0 = 7.24: Q = 10.18 m³/s.
             p.Faca(Sub()
                        Forms.resultados_dim.cmdvoltar5.PerformClick()
