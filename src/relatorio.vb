@@ -148,13 +148,13 @@ Public Class relatorio
             '   Próxima linha
             IntCtdLinhas = IntCtdLinhas + 1
 
-            '   Proximo texto
-            StrTexto = leitor.ReadLine
+            '   Proximo texto, só se couber nesta página; senão a próxima página o lê
+            If IntCtdLinhas < SngTotalLinhas Then StrTexto = leitor.ReadLine
 
         End While
 
         '   Checar se tem mais termos para imprimir, se tiver imprimir na próxima página
-        If StrTexto IsNot Nothing Then
+        If leitor.Peek() <> -1 Then
             ' While this is True the PrintPage event is raised again for the next page, reading on
             ' from the same reader.
             Texto.HasMorePages = True
@@ -166,6 +166,12 @@ Public Class relatorio
         PBrush.Dispose()
 
 
+    End Sub
+
+    ' Each print job, from the toolbar, the preview or the preview's own print button, reads the
+    ' report from its start.
+    Private Sub PrintDocument1_BeginPrint(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint
+        leitor = New StringReader(txtrel.Text)
     End Sub
 
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripButton.Click

@@ -72,20 +72,27 @@ Public Class RelatorioTests
     Public Sub Imprime_e_visualiza_pagina_a_pagina()
         Dim pasta = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
         Dim antes = If(Directory.Exists(pasta), Directory.GetFiles(pasta), {})
-        ' Sixty description lines push the report onto a second page.
+        ' Sixty description lines push the report onto a third page.
+        Dim conteudo As String = Nothing
         Using p = Relatorio(String.Join(vbLf, Enumerable.Range(1, 60).Select(Function(k) "linha " & k)))
             Dim paginas = 0
-            p.Faca(Sub() AddHandler Forms.relatorio.PrintDocument1.PrintPage, Sub() paginas += 1)
+            p.Faca(Sub()
+                       AddHandler Forms.relatorio.PrintDocument1.PrintPage, Sub() paginas += 1
+                       conteudo = Forms.relatorio.txtrel.Text
+                       ' Mono's printer draws a hundredth of an inch as a point, and an A4 page ends at
+                       ' 841 of them: a 4 in bottom margin keeps every line on the paper.
+                       Forms.relatorio.PrintDocument1.DefaultPageSettings.Margins.Bottom = 400
+                   End Sub)
             Assert.Equal("Visualizando a impressão: Canal Teste",
                          p.Modal(Sub() Forms.relatorio.PrintPreviewToolStripButton.PerformClick(),
                                  Sub(janela)
                                      System.Windows.Forms.Application.DoEvents()
                                      janela.Close()
                                  End Sub))
-            Assert.Equal(2, paginas)
+            Assert.Equal(3, paginas)
             p.Modal(Sub() Forms.relatorio.PrintToolStripButton.PerformClick(),
                     Sub(janela) Programa.Botao(janela, "OK").PerformClick())
-            Assert.Equal(4, paginas)
+            Assert.Equal(6, paginas)
         End Using
         Dim pdf As String = Nothing
         For espera = 1 To 60
@@ -94,10 +101,10 @@ Public Class RelatorioTests
             If pdf IsNot Nothing Then Exit For
         Next
         Assert.NotNull(pdf)
-        Assert.Matches("Pages:\s+2\n", Executa("pdfinfo", pdf))
-        Dim texto = Executa("pdftotext", pdf & " -")
-        Assert.Contains("PROJETO: Canal Teste", texto)
-        Assert.Contains("linha 60", texto)
+        Assert.Matches("Pages:\s+3\n", Executa("pdfinfo", pdf))
+        ' Every line of the report, in its order, none lost at a page break.
+        Dim linhas = Function(texto As String) texto.Split({vbLf(0), vbFormFeed(0)}).Select(Function(l) l.Trim()).Where(Function(l) l <> "")
+        Assert.Equal(linhas(conteudo), linhas(Executa("pdftotext", pdf & " -")))
     End Sub
 
     Private Shared Function Executa(programa As String, argumentos As String) As String
