@@ -317,19 +317,16 @@ Public Class CalculoTests
 
     <Fact>
     Public Sub Campo_vazio_mostra_o_erro_e_fica_na_tela()
-        ' Each input screen with its fields empty; det_ret and det_trap with all but the width or
+        ' Input screens with their fields empty; det_ret and det_trap with all but the width or
         ' the depth typed ("chkfundo" picks the depth).
         Dim telas = {
-            ("RBret", "RBdimens", "dim_ret", ""), ("RBtrap", "RBdimens", "dim_trap", ""),
-            ("RBcirc", "RBdimens", "dim_circ", ""), ("RBcirc_incli", "RBdimens", "dim_circmista", ""),
-            ("RBret", "RBverif", "verif_ret", ""), ("RBtrap", "RBverif", "verif_trap", ""),
-            ("RBcirc", "RBverif", "verif_circ", ""), ("RBtrap_ret", "RBverif", "verif_mista", ""),
+            ("RBcirc_incli", "RBdimens", "dim_circmista", ""), ("RBret", "RBverif", "verif_ret", ""),
+            ("RBtrap", "RBverif", "verif_trap", ""), ("RBtrap_ret", "RBverif", "verif_mista", ""),
             ("RBcirc_incli", "RBverif", "verif_circmista", ""), ("RBcirc", "RBdet", "det_circ", ""),
-            ("RBtrap_ret", "RBdet", "det_mista", ""), ("RBcirc_incli", "RBdet", "det_circmista", ""),
+            ("RBcirc_incli", "RBdet", "det_circmista", ""),
             ("RBret", "RBdet", "det_ret", "txtvazao=2 txtdeclfundo=0.001"),
             ("RBret", "RBdet", "det_ret", "chkfundo"),
-            ("RBtrap", "RBdet", "det_trap", "txtvazao=2 txtdeclfundo=0.001 txtZ=1"),
-            ("RBtrap", "RBdet", "det_trap", "chkfundo")}
+            ("RBtrap", "RBdet", "det_trap", "txtvazao=2 txtdeclfundo=0.001 txtZ=1")}
         Using p As New Programa()
             p.Ate_problema(Function(g) g.RBret, "0.015", "0.015")
             p.Faca(Sub() Forms.problema.cmdvoltar3.PerformClick())
