@@ -331,13 +331,8 @@ Public Class CalculoTests
             p.Ate_problema(Function(g) g.RBret, "0.015", "0.015")
             p.Faca(Sub() Forms.problema.cmdvoltar3.PerformClick())
             For Each t In telas
-                Dim tela As Form = Nothing
+                Dim tela = p.Tela(t.Item1, t.Item2)
                 p.Faca(Sub()
-                           CType(Forms.geom.Controls.Find(t.Item1, True)(0), RadioButton).PerformClick()
-                           Forms.geom.CmdProx2.PerformClick()
-                           CType(Forms.problema.Controls.Find(t.Item2, True)(0), RadioButton).PerformClick()
-                           Forms.problema.CmdProx3.PerformClick()
-                           tela = Forms.Pai.MdiChildren.Single(Function(f) f.Visible)
                            For Each campo In t.Item4.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
                                Dim c = tela.Controls.Find(campo.Split("="c)(0), True)(0)
                                If TypeOf c Is RadioButton Then CType(c, RadioButton).PerformClick() Else c.Text = campo.Split("="c)(1)

@@ -98,6 +98,22 @@ Public Class Programa
              End Sub)
     End Sub
 
+    ' From geom, by the names of a section's and a problem's buttons, to that problem's input
+    ' screen, which it returns.
+    Public Function Tela(secao As String, problema As String) As Form
+        Dim aberta As Form = Nothing
+        Faca(Sub()
+                 CType(Forms.geom.Controls.Find(secao, True)(0), RadioButton).PerformClick()
+                 Forms.geom.txtrug1.Text = "0.015"
+                 Forms.geom.txtrug2.Text = "0.015"
+                 Forms.geom.CmdProx2.PerformClick()
+                 CType(Forms.problema.Controls.Find(problema, True)(0), RadioButton).PerformClick()
+                 Forms.problema.CmdProx3.PerformClick()
+                 aberta = Forms.Pai.MdiChildren.Single(Function(f) f.Visible)
+             End Sub)
+        Return aberta
+    End Function
+
     ' The results screen's values, read after the program has handled its messages.
     Public Function Resultados() As String()
         Dim r As String() = Nothing

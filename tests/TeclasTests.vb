@@ -40,16 +40,7 @@ Public Class TeclasTests
             p.Faca(Sub() Forms.problema.cmdvoltar3.PerformClick())
             Confere(p, Function() Forms.geom, "txtrug1")
             For Each t In telas
-                Dim tela As Form = Nothing
-                p.Faca(Sub()
-                           CType(Forms.geom.Controls.Find(t.Item1, True)(0), RadioButton).PerformClick()
-                           Forms.geom.txtrug1.Text = "0.015"
-                           Forms.geom.txtrug2.Text = "0.015"
-                           Forms.geom.CmdProx2.PerformClick()
-                           CType(Forms.problema.Controls.Find(t.Item2, True)(0), RadioButton).PerformClick()
-                           Forms.problema.CmdProx3.PerformClick()
-                           tela = Forms.Pai.MdiChildren.Single(Function(f) f.Visible)
-                       End Sub)
+                Dim tela = p.Tela(t.Item1, t.Item2)
                 Assert.Equal(t.Item3, tela.Name)
                 Confere(p, Function() tela, t.Item4)
                 p.Faca(Sub()
