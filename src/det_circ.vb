@@ -1,6 +1,6 @@
 Public Class det_circ
 
-    Private Sub cmdvoltar3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdvoltar4.Click
+    Private Sub cmdvoltar4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdvoltar4.Click
         Me.Hide()
         problema.MdiParent = Pai
         problema.Show()
@@ -38,7 +38,7 @@ Public Class det_circ
         YY(JJ + 1) = (F(JJ) * YY(JJ - 1) - YY(JJ) * F(JJ - 1)) / (F(JJ) - F(JJ - 1))
     End Sub
 
-    Private Sub CmdProx3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
+    Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
         Try
             Pai.Q = txtvazao.Text
             Pai.I = txtdeclifundo.Text

@@ -145,12 +145,12 @@ Public Class det_ret
         problema.Show()
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chklam.CheckedChanged
+    Private Sub chklam_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chklam.CheckedChanged
         lblentrada.Text = "Largura de fundo ( m ):"
         lblentrada.Location = New Point(88, 77)
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfundo.CheckedChanged
+    Private Sub chkfundo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfundo.CheckedChanged
         lblentrada.Text = "Lâmina da água ( m ):"
         lblentrada.Location = New Point(97, 77)
     End Sub

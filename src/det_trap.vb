@@ -161,12 +161,12 @@ Public Class det_trap
     End Sub
 
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chklam.CheckedChanged
+    Private Sub chklam_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chklam.CheckedChanged
         Me.lblentrada.Text = "Largura de fundo ( m ):"
         Me.lblentrada.Location = New Point(87, 106)
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfundo.CheckedChanged
+    Private Sub chkfundo_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkfundo.CheckedChanged
         Me.lblentrada.Text = "Lâmina da água ( m ):"
         Me.lblentrada.Location = New Point(97, 106)
     End Sub

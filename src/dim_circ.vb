@@ -16,13 +16,13 @@ Public Class dim_circ
     Public BB As Double
     Public D As Double
 
-    Private Sub cmdvoltar3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdvoltar4.Click
+    Private Sub cmdvoltar4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdvoltar4.Click
         Me.Hide()
         problema.MdiParent = Pai
         problema.Show()
     End Sub
 
-    Private Sub CmdProx3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
+    Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
         'passando informações para o form abaixo
         Dim C As Pai
         Try
