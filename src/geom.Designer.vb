@@ -30,7 +30,7 @@ Partial Class geom
         Me.txtrug2 = New System.Windows.Forms.TextBox
         Me.txtrug1 = New System.Windows.Forms.TextBox
         Me.lblrug2 = New System.Windows.Forms.Label
-        Me.ldlrug1 = New System.Windows.Forms.Label
+        Me.lblrug1 = New System.Windows.Forms.Label
         Me.CmdProx2 = New System.Windows.Forms.Button
         Me.cmdvoltar2 = New System.Windows.Forms.Button
         Me.Label2 = New System.Windows.Forms.Label
@@ -125,7 +125,7 @@ Partial Class geom
         Me.grprug.Controls.Add(Me.txtrug2)
         Me.grprug.Controls.Add(Me.txtrug1)
         Me.grprug.Controls.Add(Me.lblrug2)
-        Me.grprug.Controls.Add(Me.ldlrug1)
+        Me.grprug.Controls.Add(Me.lblrug1)
         Me.grprug.Location = New System.Drawing.Point(46, 252)
         Me.grprug.Name = "grprug"
         Me.grprug.Size = New System.Drawing.Size(456, 115)
@@ -156,14 +156,14 @@ Partial Class geom
         Me.lblrug2.TabIndex = 1
         Me.lblrug2.Text = "Coeficiente de Rugosidade do Fundo :"
         '
-        'ldlrug1
+        'lblrug1
         '
-        Me.ldlrug1.AutoSize = True
-        Me.ldlrug1.Location = New System.Drawing.Point(39, 35)
-        Me.ldlrug1.Name = "ldlrug1"
-        Me.ldlrug1.Size = New System.Drawing.Size(192, 13)
-        Me.ldlrug1.TabIndex = 0
-        Me.ldlrug1.Text = "Coeficiente de Rugosidade de Talude :"
+        Me.lblrug1.AutoSize = True
+        Me.lblrug1.Location = New System.Drawing.Point(39, 35)
+        Me.lblrug1.Name = "lblrug1"
+        Me.lblrug1.Size = New System.Drawing.Size(192, 13)
+        Me.lblrug1.TabIndex = 0
+        Me.lblrug1.Text = "Coeficiente de Rugosidade de Talude :"
         '
         'CmdProx2
         '
@@ -233,7 +233,7 @@ Partial Class geom
     Friend WithEvents RBcirc As System.Windows.Forms.RadioButton
     Friend WithEvents grprug As System.Windows.Forms.GroupBox
     Friend WithEvents lblrug2 As System.Windows.Forms.Label
-    Friend WithEvents ldlrug1 As System.Windows.Forms.Label
+    Friend WithEvents lblrug1 As System.Windows.Forms.Label
     Friend WithEvents CmdProx2 As System.Windows.Forms.Button
     Friend WithEvents cmdvoltar2 As System.Windows.Forms.Button
     Friend WithEvents txtrug2 As System.Windows.Forms.TextBox

@@ -14,7 +14,7 @@ Public Class geom
     Private Sub RBret_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBret.CheckedChanged
         problema.secao = "ret"
         grprug.Enabled = True
-        ldlrug1.Text = "Coeficiente de Rugosidade de Talude :"
+        lblrug1.Text = "Coeficiente de Rugosidade de Talude :"
         lblrug2.Visible = True
         txtrug2.Visible = True
         problema.RBdimens.Enabled = True
@@ -23,7 +23,7 @@ Public Class geom
     Private Sub RBtrap_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBtrap.CheckedChanged
         problema.secao = "trap"
         grprug.Enabled = True
-        ldlrug1.Text = "Coeficiente de Rugosidade de Talude :"
+        lblrug1.Text = "Coeficiente de Rugosidade de Talude :"
         lblrug2.Visible = True
         txtrug2.Visible = True
         problema.RBdimens.Enabled = True
@@ -35,7 +35,7 @@ Public Class geom
     Private Sub RBcirc_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBcirc.CheckedChanged
         problema.secao = "circ"
         grprug.Enabled = True
-        ldlrug1.Text = "Coeficiente de Rugosidade da Parede :"
+        lblrug1.Text = "Coeficiente de Rugosidade da Parede :"
         lblrug2.Visible = False
         txtrug2.Visible = False
         problema.RBdimens.Enabled = True
@@ -53,7 +53,7 @@ Public Class geom
     Private Sub RBcirc_incli_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RBcirc_incli.CheckedChanged
         problema.secao = "circ-incli"
         grprug.Enabled = True
-        ldlrug1.Text = "Coeficiente de Rugosidade de Talude :"
+        lblrug1.Text = "Coeficiente de Rugosidade de Talude :"
         lblrug2.Visible = True
         txtrug2.Visible = True
         problema.RBdimens.Enabled = True

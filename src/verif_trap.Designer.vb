@@ -23,7 +23,7 @@ Partial Class verif_trap
         Me.txty = New System.Windows.Forms.TextBox()
         Me.txtZ = New System.Windows.Forms.TextBox()
         Me.txtdeclfundo = New System.Windows.Forms.TextBox()
-        Me.txtlagurafundo = New System.Windows.Forms.TextBox()
+        Me.txtlargurafundo = New System.Windows.Forms.TextBox()
         Me.lblasp = New System.Windows.Forms.Label()
         Me.lblz = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -39,7 +39,7 @@ Partial Class verif_trap
         Me.grptrap.Controls.Add(Me.txty)
         Me.grptrap.Controls.Add(Me.txtZ)
         Me.grptrap.Controls.Add(Me.txtdeclfundo)
-        Me.grptrap.Controls.Add(Me.txtlagurafundo)
+        Me.grptrap.Controls.Add(Me.txtlargurafundo)
         Me.grptrap.Controls.Add(Me.lblasp)
         Me.grptrap.Controls.Add(Me.lblz)
         Me.grptrap.Controls.Add(Me.Label2)
@@ -75,13 +75,13 @@ Partial Class verif_trap
         Me.txtdeclfundo.Size = New System.Drawing.Size(130, 23)
         Me.txtdeclfundo.TabIndex = 6
         '
-        'txtlagurafundo
+        'txtlargurafundo
         '
-        Me.txtlagurafundo.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtlagurafundo.Location = New System.Drawing.Point(246, 21)
-        Me.txtlagurafundo.Name = "txtlagurafundo"
-        Me.txtlagurafundo.Size = New System.Drawing.Size(130, 23)
-        Me.txtlagurafundo.TabIndex = 5
+        Me.txtlargurafundo.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtlargurafundo.Location = New System.Drawing.Point(246, 21)
+        Me.txtlargurafundo.Name = "txtlargurafundo"
+        Me.txtlargurafundo.Size = New System.Drawing.Size(130, 23)
+        Me.txtlargurafundo.TabIndex = 5
         '
         'lblasp
         '
@@ -184,7 +184,7 @@ Partial Class verif_trap
     Friend WithEvents txty As System.Windows.Forms.TextBox
     Friend WithEvents txtZ As System.Windows.Forms.TextBox
     Friend WithEvents txtdeclfundo As System.Windows.Forms.TextBox
-    Friend WithEvents txtlagurafundo As System.Windows.Forms.TextBox
+    Friend WithEvents txtlargurafundo As System.Windows.Forms.TextBox
     Friend WithEvents lblasp As System.Windows.Forms.Label
     Friend WithEvents lblz As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

@@ -18,13 +18,13 @@ Public Class verif_trap
             With Pai
                 ' These are implicit string-to-Double conversions using the current culture, so
                 ' empty or non-numeric text throws and lands in the Catch.
-                B = txtlagurafundo.Text
+                B = txtlargurafundo.Text
                 .I = txtdeclfundo.Text
                 Y = txty.Text
                 .Z = txtZ.Text
 
                 resultados_dim.rel = "Declividade de fundo (m/m)= " & txtdeclfundo.Text & vbCrLf & _
-                    "Largura de fundo (m)=" & txtlagurafundo.Text & vbCrLf & _
+                    "Largura de fundo (m)=" & txtlargurafundo.Text & vbCrLf & _
                     "Altura de água (m)= " & txty.Text & vbCrLf & _
                     "Declividade do talude (zH:1V) = " & txtZ.Text
 

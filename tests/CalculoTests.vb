@@ -115,7 +115,7 @@ Public Class CalculoTests
             p.Ate_tela(Function(g) g.RBtrap, "0.020", "0.015", Function(pr) pr.RBverif)
             p.Faca(Sub()
                        With Forms.verif_trap
-                           .txtlagurafundo.Text = "2" : .txtdeclfundo.Text = "0.001" : .txty.Text = "1" : .txtZ.Text = "1.5"
+                           .txtlargurafundo.Text = "2" : .txtdeclfundo.Text = "0.001" : .txty.Text = "1" : .txtZ.Text = "1.5"
                            .CmdProx4.PerformClick()
                        End With
                    End Sub)

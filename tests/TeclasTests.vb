@@ -30,7 +30,7 @@ Public Class TeclasTests
         Dim telas = {
             ("RBret", "RBdimens", "dim_ret", "txtvazao"), ("RBtrap", "RBdimens", "dim_trap", "txtvazao"),
             ("RBcirc", "RBdimens", "dim_circ", "txtvazao"), ("RBcirc_incli", "RBdimens", "dim_circmista", "txtvazao"),
-            ("RBret", "RBverif", "verif_ret", "txtlargurafundo"), ("RBtrap", "RBverif", "verif_trap", "txtlagurafundo"),
+            ("RBret", "RBverif", "verif_ret", "txtlargurafundo"), ("RBtrap", "RBverif", "verif_trap", "txtlargurafundo"),
             ("RBcirc", "RBverif", "verif_circ", "txtD"), ("RBtrap_ret", "RBverif", "verif_mista", "txtdecliv"),
             ("RBcirc_incli", "RBverif", "verif_circmista", "txtraio"), ("RBret", "RBdet", "det_ret", "txtvazao"),
             ("RBtrap", "RBdet", "det_trap", "txtvazao"), ("RBcirc", "RBdet", "det_circ", "txtvazao"),
