@@ -2,17 +2,17 @@ Public Class problema
     ' Section chosen on geom ("ret", "trap", "circ", "trap-ret" or "circ-incli") and problem
     ' type chosen here ("dim", "verif" or "det").
     Public secao As String
-    Public a As String
+    Public tipo As String
 
     Private Sub CmdProx3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx3.Click
         Dim tela As Form
 
-        If RBdimens.Checked Then a = "dim"
-        If RBverif.Checked Then a = "verif"
-        If RBdet.Checked Then a = "det"
+        If RBdimens.Checked Then tipo = "dim"
+        If RBverif.Checked Then tipo = "verif"
+        If RBdet.Checked Then tipo = "det"
 
         ' The same problem and section pairs that resultados_dim's Voltar reopens.
-        Select Case a & " " & secao
+        Select Case tipo & " " & secao
             Case "dim ret" : tela = dim_ret
             Case "dim trap" : tela = dim_trap
             Case "dim circ" : tela = dim_circ

@@ -13,12 +13,12 @@ Public Class relatorio
         With problema
             ' Codes not matched below leave the previous text in prob and sec, which is empty on
             ' first show.
-            If .a = "dim" Then
+            If .tipo = "dim" Then
                 prob = "DIMENSIONAMENTO"
-            ElseIf .a = "verif" Then
+            ElseIf .tipo = "verif" Then
                 prob = "VERIFICAÇÃO (Cálculo da Vazão)"
             End If
-            If .a = "det" Then
+            If .tipo = "det" Then
                 prob = "VERIFICAÇÃO (Cálculo da Lâmina d'agua)"
             End If
 

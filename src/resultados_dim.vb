@@ -13,11 +13,11 @@ Public Class resultados_dim
             linha.Visible = True
         Next
 
-        ' Reopens the input screen that matches the problem type (.a) and section (.secao). If no
+        ' Reopens the input screen that matches the problem type (.tipo) and section (.secao). If no
         ' pair matches, this form is already hidden and no screen is left open.
         With problema
 
-            If .a = "dim" Then
+            If .tipo = "dim" Then
                 If .secao = "ret" Then
                     ' MdiParent must be set before Show so the screen opens inside Pai.
                     dim_ret.MdiParent = Pai
@@ -42,7 +42,7 @@ Public Class resultados_dim
             End If
 
 
-            If .a = "verif" Then
+            If .tipo = "verif" Then
                 If .secao = "ret" Then
                     verif_ret.MdiParent = Pai
                     verif_ret.Show()
@@ -69,7 +69,7 @@ Public Class resultados_dim
                 End If
             End If
 
-            If .a = "det" Then
+            If .tipo = "det" Then
                 If .secao = "ret" Then
                     det_ret.MdiParent = Pai
                     det_ret.Show()

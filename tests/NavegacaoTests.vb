@@ -88,7 +88,7 @@ Public Class NavegacaoTests
                        With Forms.problema
                            .RBdimens.PerformClick()
                            .CmdProx3.PerformClick()
-                           Assert.Equal("dim", .a)
+                           Assert.Equal("dim", .tipo)
                            Assert.True(Forms.dim_trap.Visible)
                            Assert.Same(Forms.Pai, Forms.dim_trap.MdiParent)
                            Forms.dim_trap.cmdvoltar4.PerformClick()
