@@ -22,7 +22,6 @@ Public Class det_circmista
 
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
         Try
-            Dim thisform As Pai = Pai
             R = txtraio.Text
             I = txtdeclfundo.Text
             Q = txtvazao.Text
@@ -60,7 +59,6 @@ terminou:
             Hmed = A / B
             ' Uses hydraulic depth A/B and g = 9.8 m/s².
             Fr = Vmed / (Math.Sqrt(9.8 * Hmed))
-            thisform = Nothing
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
             Exit Sub

@@ -24,21 +24,19 @@ Public Class dim_circ
 
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
         'passando informações para o form abaixo
-        Dim C As Pai
         Try
-            C = Pai
             ' The text is converted implicitly, so an empty or non-numeric field throws and goes
             ' to the Catch below.
-            C.Q = Me.txtvazao.Text
-            C.I = Me.txtdeclifundo.Text
-            C.m = txtm.Text
+            Pai.Q = Me.txtvazao.Text
+            Pai.I = Me.txtdeclifundo.Text
+            Pai.m = txtm.Text
             resultados_dim.rel = "Vazão de projeto (m³/s)= " + Me.txtvazao.Text + vbCrLf + "Declividade de fundo (m/m)= " + Me.txtdeclifundo.Text + vbCrLf + "Razão de aspecto (m=y/D)= " + txtm.Text 'strings para salvar em relatório
 
-            Rug = C.Rug
+            Rug = Pai.Rug
             ' MM and K1 split the Manning relation so that D = MM / K1. MM holds the roughness,
             ' flow and slope terms, and K1 holds the shape terms from TET.
-            MM = ((Rug * C.Q) / (C.I ^ 0.5)) ^ 0.375
-            X = 1 - (2 * C.m)
+            MM = ((Rug * Pai.Q) / (Pai.I ^ 0.5)) ^ 0.375
+            X = 1 - (2 * Pai.m)
             ' TET is the central angle subtended by the water surface, found from X = 1 - 2m. m
             ' must lie between 0 and 1, or the square root gives NaN with no exception raised.
             ' Example: m = 0.5 gives X = 0 and TET = π.
@@ -49,14 +47,12 @@ Public Class dim_circ
             D = MM / K1
             B = D * (Math.Sin(TET / 2))
             A = ((D ^ 2) * (TET - Math.Sin(TET))) / 8
-            Vmed = C.Q / A
+            Vmed = Pai.Q / A
             ' HM is the hydraulic depth, area over top width, which the Froude number uses with g
             ' = 9.81.
             HM = A / B
             Fr = Vmed / ((9.81 * HM) ^ 0.5)
-            Y = C.m * D
-
-            C = Nothing
+            Y = Pai.m * D
 
         Catch ex As Exception
             MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")

@@ -179,11 +179,8 @@ Public Class relatorio
         ' de impressão PrintPage da classe PrintDocument
         PrintDialog1.Document = PrintDocument1
 
-        '   Preencher o arquivo de texto
-        Dim texto As String = txtrel.Text
-
         '   Direcionar para impressão
-        leitor = New StringReader(texto)
+        leitor = New StringReader(txtrel.Text)
 
         '   Caixa de Dialogo
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
@@ -195,10 +192,9 @@ Public Class relatorio
 
     Private Sub PrintPreviewToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripButton.Click
         Try
-            Dim texto As String = txtrel.Text
             ' The reader is built anew on each preview, because an earlier print or preview has
             ' already read it to the end.
-            leitor = New StringReader(texto)
+            leitor = New StringReader(txtrel.Text)
             Dim controlador = PrintDocument1.PrintController
             With New PrintPreviewDialog
                 .Document = PrintDocument1

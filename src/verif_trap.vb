@@ -91,9 +91,8 @@ Public Class verif_trap
         problema.Show()
     End Sub
     Private Sub FKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        Dim ctl As Control = Me.ActiveControl
         If e.KeyChar = Convert.ToChar(Keys.Enter) Then
-            If TypeOf ctl Is TextBox Then
+            If TypeOf Me.ActiveControl Is TextBox Then
                 e.Handled = True
                 SendKeys.Send("{TAB}")
             End If
