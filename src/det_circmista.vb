@@ -126,10 +126,10 @@ terminou:
         End If
         ' Swaps , and . to the culture's decimal separator so the implicit String-to-Double
         ' conversions in CmdProx4_Click parse.
-        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." And e.KeyChar = CStr(",") Then
+        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." And e.KeyChar = "," Then
             e.Handled = True
             SendKeys.Send(".")
-        ElseIf System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "," And e.KeyChar = CStr(".") Then
+        ElseIf System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "," And e.KeyChar = "." Then
             e.Handled = True
             SendKeys.Send(",")
         End If

@@ -183,10 +183,10 @@ Public Class det_trap
         End If
         ' Swaps a typed comma or dot for the culture's decimal separator, so the implicit
         ' conversions read it.
-        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." And Convert.ToString(e.KeyChar) = "," Then
+        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." And e.KeyChar = "," Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(".")
-        ElseIf System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "," And Convert.ToString(e.KeyChar) = "." Then
+        ElseIf System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "," And e.KeyChar = "." Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send(",")
         End If

@@ -176,10 +176,10 @@ Public Class verif_mista
 
         ' Swaps comma and period to the culture's decimal separator, so either key parses in the
         ' implicit conversions.
-        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." And CStr(e.KeyChar) = "," Then
+        If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." And e.KeyChar = "," Then
             e.Handled = True
             Call SendKeys.Send(".")
-        ElseIf System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "," And CStr(e.KeyChar) = "." Then
+        ElseIf System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "," And e.KeyChar = "." Then
             e.Handled = True
             Call SendKeys.Send(",")
         End If

@@ -98,14 +98,14 @@ Public Class verif_ret
         End If
         ' verifica vírgula ou ponto e troca se necessário
         If System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "." _
-             And CStr(e.KeyChar) = "," Then
+             And e.KeyChar = "," Then
             ' The typed key is dropped and the swapped one sent; the resent key already matches
             ' the separator, so it passes unchanged.
             e.Handled = True
             'transforma a virgula pressionada em ponto na caixa de texto
             SendKeys.Send(".")            ' Simula pressionar a tecla ponto
         ElseIf System.Globalization.NumberFormatInfo.CurrentInfo.NumberDecimalSeparator = "," _
-                   And CStr(e.KeyChar) = "." Then
+                   And e.KeyChar = "." Then
             e.Handled = True
             'transforma o ponto pressionado na caixa de texto em virgula
             SendKeys.Send(",")
