@@ -125,7 +125,7 @@ ERROR_TRAP:
 
     Private Sub FKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
         ' KeyPreview lets the form see Enter first, and Enter moves to the next field.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             If TypeOf Me.ActiveControl Is TextBox Then
                 e.Handled = True
                 SendKeys.Send("{TAB}")

@@ -58,17 +58,17 @@ Public Class det_mista
 
             ' The report is built before solving, so it echoes the raw entries.
             With resultados_dim
-                .rel = "Vazão (m³/s)= " & txtvazao.Text & Chr(13) & Chr(10) & _
-                       "Declividade de fundo (m/m)= " & txtdecliv.Text & Chr(13) & Chr(10) & _
-                       " CANAL PRINCIPAL: " & Chr(13) & Chr(10) & "Largura de fundo (m)=" & txtlargPR.Text & Chr(13) & Chr(10) & _
-                            "Altura máxima de água sem considerar inundação (m)= " & txtalturaPR.Text & Chr(13) & Chr(10) & _
-                            "Declividade do talude (zH:1V) = " & txtZPR.Text & Chr(13) & Chr(10) & _
-                            "Rugosidade (SI)= " & txtrugPR.Text & Chr(13) & Chr(10) & _
-                            " CANAL SECUNDÁRIO ESQUERDO: " & Chr(13) & Chr(10) & "Largura de fundo (m)=" & txtlargESQ.Text & Chr(13) & Chr(10) & _
-                             "Declividade do talude (zH:1V) = " & txtzESQ.Text & Chr(13) & Chr(10) & _
-                             "Rugosidade (SI)= " & txtrugESQ.Text & Chr(13) & Chr(10) & _
-                            " CANAL SECUNDÁRIO DIREITO: " & Chr(13) & Chr(10) & "Largura de fundo (m)=" & txtlargDIR.Text & Chr(13) & Chr(10) & _
-                             "Declividade do talude (zH:1V) = " & txtzDIR.Text & Chr(13) & Chr(10) & _
+                .rel = "Vazão (m³/s)= " & txtvazao.Text & vbCrLf & _
+                       "Declividade de fundo (m/m)= " & txtdecliv.Text & vbCrLf & _
+                       " CANAL PRINCIPAL: " & vbCrLf & "Largura de fundo (m)=" & txtlargPR.Text & vbCrLf & _
+                            "Altura máxima de água sem considerar inundação (m)= " & txtalturaPR.Text & vbCrLf & _
+                            "Declividade do talude (zH:1V) = " & txtZPR.Text & vbCrLf & _
+                            "Rugosidade (SI)= " & txtrugPR.Text & vbCrLf & _
+                            " CANAL SECUNDÁRIO ESQUERDO: " & vbCrLf & "Largura de fundo (m)=" & txtlargESQ.Text & vbCrLf & _
+                             "Declividade do talude (zH:1V) = " & txtzESQ.Text & vbCrLf & _
+                             "Rugosidade (SI)= " & txtrugESQ.Text & vbCrLf & _
+                            " CANAL SECUNDÁRIO DIREITO: " & vbCrLf & "Largura de fundo (m)=" & txtlargDIR.Text & vbCrLf & _
+                             "Declividade do talude (zH:1V) = " & txtzDIR.Text & vbCrLf & _
                              "Rugosidade (SI)= " & txtrugDIR.Text
             End With
 
@@ -223,7 +223,7 @@ Public Class det_mista
     Private Sub FKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         'transfere o foco do teclado se a tecla enter pressionada
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             If Not Me.ActiveControl Is Nothing AndAlso _
                TypeOf Me.ActiveControl Is TextBox Then
                 e.Handled = True

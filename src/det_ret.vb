@@ -157,7 +157,7 @@ Public Class det_ret
 
     Private Sub FKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter moves focus the way Tab does; this works because KeyPreview is on.
-        If (e.KeyChar = Convert.ToChar(13) AndAlso TypeOf Me.ActiveControl Is TextBox) Then
+        If (e.KeyChar = Convert.ToChar(Keys.Return) AndAlso TypeOf Me.ActiveControl Is TextBox) Then
             e.Handled = True
             SendKeys.Send("{TAB}")
         End If

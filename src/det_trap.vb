@@ -35,7 +35,7 @@ Public Class det_trap
                 Pai.Z = txtZ.Text
                 If chklam.Checked = True Then B = txtentrada.Text Else Y = txtentrada.Text
             Catch ex As Exception
-                MsgBox("Erro: Campo vazio ou invalido", 16, "Erro")
+                MsgBox("Erro: Campo vazio ou invalido", MsgBoxStyle.Critical, "Erro")
                 Exit Sub
             End Try
             If chklam.Checked = True Then
@@ -177,7 +177,7 @@ Public Class det_trap
 
     Private Sub FKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter in a text box moves focus like Tab.
-        If (e.KeyChar = Convert.ToChar(13)) AndAlso (TypeOf Me.ActiveControl Is TextBox) Then
+        If (e.KeyChar = Convert.ToChar(Keys.Return)) AndAlso (TypeOf Me.ActiveControl Is TextBox) Then
             e.Handled = True
             System.Windows.Forms.SendKeys.Send("{TAB}")
         End If

@@ -89,7 +89,7 @@ Public Class dim_circ
     Private Sub FKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
 
         ' This fires for keys typed in any field because KeyPreview is set on the form.
-        If e.KeyChar = Convert.ToChar(13) Then  'Aviso para não dar bip
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then  'Aviso para não dar bip
             If TypeOf (Me.ActiveControl) Is TextBox Then
                 e.Handled = True
                 SendKeys.Send("{TAB}")

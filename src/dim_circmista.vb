@@ -93,7 +93,7 @@ Public Class dim_circmista
     Private Sub FKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
 
         'Se o caractere digitado for enter, passa para o proximo campo
-        If e.KeyChar = Convert.ToChar(13) AndAlso TypeOf Me.ActiveControl Is TextBox Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) AndAlso TypeOf Me.ActiveControl Is TextBox Then
             ' Dropping the Enter key and sending TAB moves focus to the next field in tab order.
             e.Handled = True
             System.Windows.Forms.SendKeys.Send("{TAB}")

@@ -95,7 +95,7 @@ Public Class dim_ret
     Private Sub FKeyPress(ByVal sender As Object, _
   ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
         ' Enter moves to the next control instead of being typed into the box.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             If TypeOf Me.ActiveControl Is System.Windows.Forms.TextBox Then
                 e.Handled = True
                 SendKeys.Send("{TAB}")

@@ -105,7 +105,7 @@ Public Class geom
     ''' becomes the current culture's decimal separator.
     ''' </summary>
     Private Sub FKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles Me.KeyPress
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
             e.Handled = True
             Windows.Forms.SendKeys.Send("{TAB}")
         End If

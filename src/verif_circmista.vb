@@ -1,7 +1,7 @@
 Public Class verif_circmista
     Public Rug, MM, HM, B, K, Y, Vmed, A, T, Fr As Double
     Public ACT(10) As Double
-    Public R, PI, Q, m, Z As Double
+    Public R, Q, m, Z As Double
     Private Sub CmdProx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmdProx4.Click
         Try
             With Pai
@@ -13,10 +13,9 @@ Public Class verif_circmista
                 Z = txtZ.Text
                 resultados_dim.rel = "Declividade de fundo (m/m) = " & txtdeclfundo.Text & vbCrLf & "Raio do fundo (m)=" & txtraio.Text & vbCrLf & "Declividade de talude (zH:1V)=" & txtZ.Text & vbCrLf & "Altura de água  (m)= " & txtaltura.Text
 
-                PI = 4 * Math.Atan(1)
                 ' Half-angle of the rounded bottom, π/2 − atan(Z); for Z = 1 it is π/4 ≈ 0.785
                 ' rad.
-                ACT(10) = PI / 2 + Math.Atan(-Z)
+                ACT(10) = Math.PI / 2 + Math.Atan(-Z)
                 m = Y / R
                 ' Combined roughness: a weighted square-root mean of the bottom (.RugF) and side
                 ' (.RugT) roughnesses, weighted by lengths relative to R.

@@ -165,7 +165,7 @@ Public Class verif_mista
     Private Sub FKeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles MyBase.KeyPress
 
         ' KeyPreview routes keys here first; Enter in a text box moves to the next field.
-        If e.KeyChar = Convert.ToChar(13) Then
+        If e.KeyChar = Convert.ToChar(Keys.Return) Then
 
             If TypeOf Me.ActiveControl Is TextBox Then
                 e.Handled = True
