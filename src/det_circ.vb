@@ -73,7 +73,6 @@ Public Class det_circ
             Next
 
 
-2001:
             '----------------------cálculos---------
 
             Y = (D * (1 - Math.Cos(YYY / 2))) / 2 'lamina d'água
@@ -117,9 +116,6 @@ Public Class det_circ
         resultados_dim.Show()
         resultados_dim.FormBorderStyle = Windows.Forms.FormBorderStyle.FixedToolWindow
         resultados_dim.Dock = DockStyle.Fill
-ERROR_TRAP:
-3000:
-        Exit Sub
     End Sub
 
 

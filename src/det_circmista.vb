@@ -39,7 +39,6 @@ Public Class det_circmista
             F3()
             F(2) = FF
             JJ = 2
-Laco2:
             Do
                 newton()
                 YYY = YY(JJ + 1)
@@ -52,7 +51,7 @@ Laco2:
                 JJ = JJ + 1
             Loop While JJ <= 15
 terminou:
-2002:       Y = YYY
+            Y = YYY
             A = (R ^ 2 / Z) * (((Y * Z / R) + Math.Sqrt(1 + Z ^ 2) - Z) ^ 2 - (1 - Z * act))
             Vmed = Q / A
             B = (2 * R) * (((Z * Y) / R + Math.Sqrt(1 + Z ^ 2) - Z))

@@ -96,7 +96,7 @@ Public Class det_ret
                     F(JJ + 1) = FF
                 Next JJ
             End If
-2000:       Y = YYY
+            Y = YYY
             ' In width mode YYY still holds the entered depth, so Y is unchanged.
             A = (B + .Z * Y) * Y
             P = B + 2 * Y * Math.Sqrt(1 + .Z ^ 2)

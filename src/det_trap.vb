@@ -110,7 +110,7 @@ Public Class det_trap
                     End If
                 Next
             End If
-2000:       Y = YYY
+            Y = YYY
             A = (B + (Pai.Z * Y)) * Y
             P = B + 2 * Y * Math.Sqrt(1 + Pai.Z ^ 2)
             Rh = A / P 'raio hidraulico
