@@ -1,10 +1,10 @@
 Public Class dim_circmista
 
     Public Rug As Double 'rugosidade interpolada
-    Public MM As Double 'parametro para A01ajuste mizuno
+    Public MM As Double 'parametro para ajuste mizuno
     Public HM As Double 'profundidade média hidraulica
     Public B As Double 'largura de fundo
-    Public K As Double 'parametro para A01 ajuste mixuto
+    Public K As Double 'parametro para ajuste mixuto
     Public Y As Double 'altura de agua
     Public Vmed As Double 'velocidade media
     Public A As Double 'area molhada
