@@ -69,9 +69,9 @@ Public Class relatorio
             'Esse caixa de dialogo significa que o valor da propriedades do objeto é OK.
             If (SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK) Then
                 'Cria uma nova instacia no arquivo de texto 
-                Dim relatorio As New FileStream(SaveFileDialog1.FileName, FileMode.Create, FileAccess.Write)
+                Dim arquivo As New FileStream(SaveFileDialog1.FileName, FileMode.Create, FileAccess.Write)
                 'Concer classe StremWritter com StreamWritter.
-                Dim writer As New StreamWriter(relatorio)
+                Dim writer As New StreamWriter(arquivo)
 
                 'Escrever um arquivo OK
                 writer.Flush()
@@ -111,7 +111,7 @@ Public Class relatorio
 
 
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, _
-   ByVal Texto As System.Drawing.Printing.PrintPageEventArgs) _
+   ByVal e As System.Drawing.Printing.PrintPageEventArgs) _
    Handles PrintDocument1.PrintPage
 
         '   Contadores e variáveis
@@ -124,14 +124,14 @@ Public Class relatorio
         '   Inicia Variáveis
         Dim YLinhaInicial As Single = 0
         IntCtdLinhas = 0
-        SngLeftMargin = Texto.MarginBounds.Left
-        SngTopMargin = Texto.MarginBounds.Top
+        SngLeftMargin = e.MarginBounds.Left
+        SngTopMargin = e.MarginBounds.Top
         StrTexto = Nothing
         FontePadrao = txtrel.Font
         Dim PBrush As New SolidBrush(Color.Black)
 
         '   Quantas linhas temos pra imprimir na página?
-        SngTotalLinhas = Texto.MarginBounds.Height / FontePadrao.GetHeight(Texto.Graphics)
+        SngTotalLinhas = e.MarginBounds.Height / FontePadrao.GetHeight(e.Graphics)
 
         '   Ler a primeira linha
         StrTexto = leitor.ReadLine
@@ -140,10 +140,10 @@ Public Class relatorio
         While (IntCtdLinhas < SngTotalLinhas)
 
             '   Calcular em que ponto devemos imprimir a linha
-            YLinhaInicial = SngTopMargin + (IntCtdLinhas * FontePadrao.GetHeight(Texto.Graphics))
+            YLinhaInicial = SngTopMargin + (IntCtdLinhas * FontePadrao.GetHeight(e.Graphics))
 
             '   Desenhar a linha
-            Texto.Graphics.DrawString(StrTexto, FontePadrao, PBrush, SngLeftMargin, YLinhaInicial, New StringFormat)
+            e.Graphics.DrawString(StrTexto, FontePadrao, PBrush, SngLeftMargin, YLinhaInicial, New StringFormat)
 
             '   Próxima linha
             IntCtdLinhas = IntCtdLinhas + 1
@@ -157,9 +157,9 @@ Public Class relatorio
         If leitor.Peek() <> -1 Then
             ' While this is True the PrintPage event is raised again for the next page, reading on
             ' from the same reader.
-            Texto.HasMorePages = True
+            e.HasMorePages = True
         Else
-            Texto.HasMorePages = False
+            e.HasMorePages = False
         End If
 
         '   Liberar o Pincel
