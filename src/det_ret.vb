@@ -49,7 +49,7 @@ Public Class det_ret
                 Call Fsub()
                 F(1) = FF
                 ' The secant step needs a second, distinct point before it can run.
-                YY(2) = 1.1 * YY((1))
+                YY(2) = 1.1 * YY(1)
                 YYY = YY(2)
                 ' Composite roughness, weighting bed width by RugF² and the two walls by RugT².
                 ' For example, B 2, Y 1, RugF 0.015 and RugT 0.020 give about 0.0177.
@@ -121,15 +121,15 @@ Public Class det_ret
             .Label9.Text = "Froude ="
             .Label10.Text = "Declividade de Fundo (m/m)="
             .TextBox1.Text = Format(Rug, "0.000")
-            .TextBox2.Text = Format((Pai.Z), "#0.00#")
-            .TextBox3.Text = Format((Y), "#0.00")
-            .TextBox4.Text = Format((B), "##0.00")
-            .TextBox5.Text = Format((A), "###0.00")
-            .TextBox6.Text = Format((T), "#0.00")
-            .TextBox7.Text = Format((Vmed), "#0.00")
-            .TextBox8.Text = Format((Pai.Q), "###0.00")
-            .TextBox9.Text = Format((Fr), "#0.00")
-            .TextBox10.Text = Format((Pai.I), "0.00000")
+            .TextBox2.Text = Format(Pai.Z, "#0.00#")
+            .TextBox3.Text = Format(Y, "#0.00")
+            .TextBox4.Text = Format(B, "##0.00")
+            .TextBox5.Text = Format(A, "###0.00")
+            .TextBox6.Text = Format(T, "#0.00")
+            .TextBox7.Text = Format(Vmed, "#0.00")
+            .TextBox8.Text = Format(Pai.Q, "###0.00")
+            .TextBox9.Text = Format(Fr, "#0.00")
+            .TextBox10.Text = Format(Pai.I, "0.00000")
 
         End With
         Me.Hide()
