@@ -53,34 +53,34 @@ Public Class verif_mista
 
 
             'calculando ALFA1 e ALFA2
-            ALFA1 = 1
-            ALFA2 = 1
+            alfa1 = 1
+            alfa2 = 1
 
             ' ALFA stays 1 only when a bed has zero width and zero slope, that is, it is absent.
             ' It then zeroes that bed's area and perimeter, and the main channel's bank rises
             ' through Y1 instead.
-            If B1 <> 0 Then ALFA1 = 0
-            If B2 <> 0 Then ALFA2 = 0
+            If B1 <> 0 Then alfa1 = 0
+            If B2 <> 0 Then alfa2 = 0
 
-            If B1 = 0 And Z1 <> 0 Then ALFA1 = 0
-            If B2 = 0 And Z2 <> 0 Then ALFA2 = 0
+            If B1 = 0 And Z1 <> 0 Then alfa1 = 0
+            If B2 = 0 And Z2 <> 0 Then alfa2 = 0
 
             'calculando a AREA MOLHADA
-            A1 = (B1 + (Y1 * Z1 / 2)) * Y1 * (1 - ALFA1)
-            A2 = (B2 + (Y1 * Z2 / 2)) * Y1 * (1 - ALFA2)
+            A1 = (B1 + (Y1 * Z1 / 2)) * Y1 * (1 - alfa1)
+            A2 = (B2 + (Y1 * Z2 / 2)) * Y1 * (1 - alfa2)
             ' Main channel: the below-bank trapezoid Y0*(B0+Z0*Y0), plus the strip above it of
             ' width B0+2*Z0*Y0 over Y1, plus a Z0*Y1²/2 triangle per absent bed. For B0=2, Y0=1,
             ' Z0=1, Y1=0.5 with both beds present: 0.5*4 + 1*3 = 5 m².
             A0 = (Y1 * (B0 + 2 * Z0 * Y0)) + (Y0 * (B0 + Z0 * Y0)) _
-                  + (ALFA1 + ALFA2) * Z0 * Y1 ^ 2 / 2
+                  + (alfa1 + alfa2) * Z0 * Y1 ^ 2 / 2
 
             'calculando o PERIMETRO MOLHADO
 
-            P1 = (B1 + (Y1 * Math.Sqrt(1 + Z1 ^ 2))) * (1 - ALFA1)
-            P2 = (B2 + (Y1 * Math.Sqrt(1 + Z2 ^ 2))) * (1 - ALFA2)
+            P1 = (B1 + (Y1 * Math.Sqrt(1 + Z1 ^ 2))) * (1 - alfa1)
+            P2 = (B2 + (Y1 * Math.Sqrt(1 + Z2 ^ 2))) * (1 - alfa2)
             ' Z is horizontal per unit vertical, so each bank is depth*sqrt(1+Z²). The vertical
             ' planes between main channel and beds are not added to any perimeter.
-            P0 = B0 + (2 * Y0 * Math.Sqrt(1 + Z0 ^ 2)) + (ALFA1 + ALFA2) * Y1 * Math.Sqrt(1 + Z0 ^ 2)
+            P0 = B0 + (2 * Y0 * Math.Sqrt(1 + Z0 ^ 2)) + (alfa1 + alfa2) * Y1 * Math.Sqrt(1 + Z0 ^ 2)
 
             'calculando as VAZOES
 
@@ -103,7 +103,7 @@ Public Class verif_mista
             Q0 = Math.Sqrt(I) / Rug0 * ((A0 ^ (5 / 3)) / (P0 ^ (2 / 3)))
 
             'calculando a LARGURA DA SUPERFICIE
-            T = B0 + B1 + B2 + 2 * Z0 * Y0 + (Z1 * Y1) + (Z2 * Y1) + (ALFA1 + ALFA2) * Z0 * Y1
+            T = B0 + B1 + B2 + 2 * Z0 * Y0 + (Z1 * Y1) + (Z2 * Y1) + (alfa1 + alfa2) * Z0 * Y1
 
             'calculando a AREA TOTAL MOLHADA 
             A = A1 + A2 + A0
