@@ -179,9 +179,6 @@ Public Class relatorio
         ' de impressão PrintPage da classe PrintDocument
         PrintDialog1.Document = PrintDocument1
 
-        '   Direcionar para impressão
-        leitor = New StringReader(txtrel.Text)
-
         '   Caixa de Dialogo
         If PrintDialog1.ShowDialog() = DialogResult.OK Then
             ' Imprimir o relatorio
@@ -192,9 +189,6 @@ Public Class relatorio
 
     Private Sub PrintPreviewToolStripButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripButton.Click
         Try
-            ' The reader is built anew on each preview, because an earlier print or preview has
-            ' already read it to the end.
-            leitor = New StringReader(txtrel.Text)
             Dim controlador = PrintDocument1.PrintController
             With New PrintPreviewDialog
                 .Document = PrintDocument1
